@@ -1,0 +1,138 @@
+Imports MySql.Data.MySqlClient
+Imports System.Text.RegularExpressions
+
+
+Public Class Form3
+
+
+    Dim MySqlConnection As MySqlConnection
+
+    Private Sub btnRegistered_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRegistered.Click
+
+        MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection
+        MySqlConnection.ConnectionString = _
+        "server=db4free.net;port=3306 ;user id=YOUR_DB_USER ;password=YOUR_DB_PASSWORD;database=userid ; Connection Timeout=60 ; "
+
+        Dim reader As MySqlDataReader
+        Dim MySqlCommand As MySqlCommand
+        Dim MySqlDataAdapter As MySqlDataAdapter
+        Dim sqlQuery As String
+
+        Try
+            MySqlConnection.Open()
+
+        Catch ex As MySqlException
+            MsgBox("Error connecting to database")
+            Me.Close()
+            Exit Sub
+
+        End Try
+
+
+        ' Check the e-mail address against the regular expression.
+        Dim isEmail As Boolean
+        Try
+
+            isEmail = Regex.IsMatch(Email.Text, "\A(?:[a-z0-9!#$%&'*+/=?^_`{|}~-]+(?:\.[a-z0-9!#$%&'*+/=?^_`{|}~-]+)*@(?:[a-z0-9](?:[a-z0-9-]*[a-z0-9])?\.)+[a-z0-9](?:[a-z0-9-]*[a-z0-9])?)\Z", RegexOptions.IgnoreCase)
+        Catch ex As ArgumentException
+            ' Syntax error in the regular expression.
+        End Try
+
+
+        If isEmail = False Then
+            MsgBox("Not a valid Email address", MsgBoxStyle.Critical, "Error")
+
+        Else
+            MsgBox("You are now registered", MsgBoxStyle.Information)
+            MySqlDataAdapter = New MySqlDataAdapter()
+            sqlQuery = "Select * FROM Login WHERE User = @User;"
+            MySqlCommand = New MySqlCommand()
+            MySqlCommand.Connection = MySqlConnection
+            MySqlCommand.CommandText = sqlQuery
+            MySqlCommand.Parameters.AddWithValue("@User", Username.Text)
+            MySqlDataAdapter.SelectCommand = MySqlCommand
+
+            If Username.Text = "" Then
+                MsgBox("Enter a Username ")
+            ElseIf Password.Text = "" Then
+                MsgBox("Enter a  Password")
+            ElseIf Email.Text = "" Then
+                MsgBox("Enter a valid Imail")
+            ElseIf (Password.Text <> Retype.Text) Then
+                MsgBox("Imvalid password")
+            Else
+                reader = MySqlCommand.ExecuteReader
+                If reader.HasRows = "0" Then
+
+                    MySqlCommand.Connection.Close()
+                    MySqlCommand.Connection.Open()
+                    Dim MySqlDataAdapter_new As New MySqlDataAdapter
+                    sqlQuery = "INSERT INTO Login (User,Password,EMail) VALUES (@NewUser,@Password,@EMail)"
+                    MySqlCommand.Connection = MySqlConnection
+                    MySqlCommand.CommandText = sqlQuery
+                    MySqlCommand.Parameters.Clear()
+                    MySqlCommand.Parameters.AddWithValue("@NewUser", Username.Text & " ")
+                    MySqlCommand.Parameters.AddWithValue("@Password", Password.Text)
+                    MySqlCommand.Parameters.AddWithValue("@EMail", Email.Text & " ")
+                    MySqlDataAdapter_new.SelectCommand = MySqlCommand
+                    reader = MySqlCommand.ExecuteReader
+                ElseIf reader.HasRows = "1" Then
+                    MsgBox("Existing Username", MsgBoxStyle.Critical)
+
+
+                Else
+                    Application.Restart()
+                End If
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+
+    Private Sub Retype_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Retype.TextChanged
+        If (Password.Text <> Retype.Text) Then
+            Label5.Text = "Imvalid password"
+        Else
+            Label5.Text = ""
+        End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+
+        If Username.Text = "" Then
+            btnRegistered.Visible = False
+        ElseIf Password.Text = "" Then
+            btnRegistered.Visible = False
+
+        ElseIf Email.Text = "" Then
+            btnRegistered.Visible = False
+
+        Else
+
+            CheckBox1.Checked = True
+            btnRegistered.Visible = True
+
+
+        End If
+    End Sub
+
+    Public Function vldEmail(ByVal emlAddress As String) As Boolean
+        Dim objRegEx As System.Text.RegularExpressions.Regex = _
+        New System.Text.RegularExpressions.Regex("^([a-zA-Z0-9_\-\.]+)@[a-z0-9-]+(\.[a-z0-9-]+)*(\.[a-z]{2,3})$")
+        vldEmail = False
+        If emlAddress = "" Then
+            vldEmail = False
+        Else
+            vldEmail = objRegEx.IsMatch(emlAddress)
+        End If
+    End Function
+
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
