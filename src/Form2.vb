@@ -19,13 +19,13 @@ Public Class Form2
         Select Case k
             Case 24
                 lblPrice.Text = Math.Round(txtValue.Text * txtTotal.Text, 3)
-                lblGram.Text = Math.Round(lblPrice.Text / 31.1011, 3)
+                lblGram.Text = Math.Round(lblPrice.Text / 31.1034768, 3)
             Case Is < 24
                 ' The karat scales the ounce price by karat/24, then the quantity multiplies it.
                 ' For example, a total of 2000 at 18 karat gives 2000 / (24 / 18) = 1500, and 1500
-                ' / 31.1011 ≈ 48.230 per gram.
+                ' / 31.1034768 ≈ 48.226 per gram.
                 lblPrice.Text = Math.Round((txtTotal.Text / (24 / lstListBox1.SelectedItem)) * txtValue.Text, 3)
-                lblGram.Text = Math.Round(lblPrice.Text / 31.1011, 3)
+                lblGram.Text = Math.Round(lblPrice.Text / 31.1034768, 3)
             Case Else
                 MsgBox("Select Karat", MsgBoxStyle.Critical, "Karat Select")
         End Select
@@ -74,8 +74,7 @@ Public Class Form2
         Select Case k
             Case 24
                 lblPrice.Text = Math.Round(txtValue.Text * txtTotal.Text * result, 3)
-                ' Divides by 31.1034768 grams per ounce, so gram values differ slightly from the
-                ' EUR/USD button's.
+                ' Divides by 31.1034768 grams per troy ounce, as the EUR/USD button does.
                 lblGram.Text = Math.Round(lblPrice.Text / 31.1034768, 3)
             Case Is < 24
                 lblPrice.Text = Math.Round(((txtTotal.Text / (24 / lstListBox1.SelectedItem)) * txtValue.Text * result), 3)

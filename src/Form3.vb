@@ -11,7 +11,7 @@ Public Class Form3
 
         MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection
         MySqlConnection.ConnectionString = _
-        "server=db4free.net;port=3306 ;user id=YOUR_DB_USER ;password=YOUR_DB_PASSWORD;database=userid ; Connection Timeout=60 ; "
+        My.MySettings.Default.useridConnectionString
 
         Dim reader As MySqlDataReader
         Dim MySqlCommand As MySqlCommand
