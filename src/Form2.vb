@@ -16,15 +16,16 @@ Public Class Form2
 
     Private Sub btnCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculator.Click
         Dim k As Double = lstListBox1.SelectedItem
+        Dim quantity As Double = If(IsNumeric(txtValue.Text), CDbl(txtValue.Text), 0)
         Select Case k
             Case 24
-                lblPrice.Text = Math.Round(txtValue.Text * txtTotal.Text, 3)
+                lblPrice.Text = Math.Round(quantity * txtTotal.Text, 3)
                 lblGram.Text = Math.Round(lblPrice.Text / 31.1034768, 3)
             Case Is < 24
                 ' The karat scales the ounce price by karat/24, then the quantity multiplies it.
                 ' For example, a total of 2000 at 18 karat gives 2000 / (24 / 18) = 1500, and 1500
                 ' / 31.1034768 ≈ 48.226 per gram.
-                lblPrice.Text = Math.Round((txtTotal.Text / (24 / lstListBox1.SelectedItem)) * txtValue.Text, 3)
+                lblPrice.Text = Math.Round((txtTotal.Text / (24 / lstListBox1.SelectedItem)) * quantity, 3)
                 lblGram.Text = Math.Round(lblPrice.Text / 31.1034768, 3)
             Case Else
                 MsgBox("Select Karat", MsgBoxStyle.Critical, "Karat Select")
@@ -63,6 +64,7 @@ Public Class Form2
     Private Sub btnBGN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBGN.Click
         Dim result As Double
         Dim k As Double = lstListBox1.SelectedItem
+        Dim quantity As Double = If(IsNumeric(txtValue.Text), CDbl(txtValue.Text), 0)
         ' The fixed leva-per-euro rate.
         Dim dollartoeur As Double = 1.95583
         If cbMeasure.Text = "EUR" Then
@@ -73,16 +75,16 @@ Public Class Form2
         End If
         Select Case k
             Case 24
-                lblPrice.Text = Math.Round(txtValue.Text * txtTotal.Text * result, 3)
+                lblPrice.Text = Math.Round(quantity * txtTotal.Text * result, 3)
                 ' Divides by 31.1034768 grams per troy ounce, as the EUR/USD button does.
                 lblGram.Text = Math.Round(lblPrice.Text / 31.1034768, 3)
             Case Is < 24
-                lblPrice.Text = Math.Round(((txtTotal.Text / (24 / lstListBox1.SelectedItem)) * txtValue.Text * result), 3)
+                lblPrice.Text = Math.Round(((txtTotal.Text / (24 / lstListBox1.SelectedItem)) * quantity * result), 3)
                 lblGram.Text = Math.Round(lblPrice.Text / 31.1034768, 3)
             Case Else
                 MsgBox("Select Karat", MsgBoxStyle.Critical, "Karat Select")
         End Select
-        If txtValue.Text <= 0 Then
+        If quantity <= 0 Then
             MsgBox("Enter a Value", MsgBoxStyle.Critical, "Value")
         ElseIf txtCurrency.Text = "Ounce" And lblGram.Text > 40 Then
             lblGram.ForeColor = Color.Red

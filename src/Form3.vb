@@ -43,7 +43,6 @@ Public Class Form3
             MsgBox("Not a valid Email address", MsgBoxStyle.Critical, "Error")
 
         Else
-            MsgBox("You are now registered", MsgBoxStyle.Information)
             MySqlDataAdapter = New MySqlDataAdapter()
             sqlQuery = "Select * FROM Login WHERE User = @User;"
             MySqlCommand = New MySqlCommand()
@@ -71,11 +70,12 @@ Public Class Form3
                     MySqlCommand.Connection = MySqlConnection
                     MySqlCommand.CommandText = sqlQuery
                     MySqlCommand.Parameters.Clear()
-                    MySqlCommand.Parameters.AddWithValue("@NewUser", Username.Text & " ")
-                    MySqlCommand.Parameters.AddWithValue("@Password", Password.Text)
-                    MySqlCommand.Parameters.AddWithValue("@EMail", Email.Text & " ")
+                    MySqlCommand.Parameters.AddWithValue("@NewUser", Username.Text)
+                    MySqlCommand.Parameters.AddWithValue("@Password", HashPassword(Password.Text))
+                    MySqlCommand.Parameters.AddWithValue("@EMail", Email.Text)
                     MySqlDataAdapter_new.SelectCommand = MySqlCommand
                     reader = MySqlCommand.ExecuteReader
+                    MsgBox("You are now registered", MsgBoxStyle.Information)
                 ElseIf reader.HasRows = "1" Then
                     MsgBox("Existing Username", MsgBoxStyle.Critical)
 
@@ -86,6 +86,7 @@ Public Class Form3
             End If
 
         End If
+        MySqlConnection.Close()
 
     End Sub
 
@@ -114,12 +115,18 @@ Public Class Form3
 
         Else
 
-            CheckBox1.Checked = True
-            btnRegistered.Visible = True
+            btnRegistered.Visible = CheckBox1.Checked
 
 
         End If
     End Sub
+
+    ' The password is stored as a salted PBKDF2-SHA256 hash: Base64 salt, a colon, Base64 hash.
+    Private Function HashPassword(ByVal plain As String) As String
+        Using pbkdf2 As New System.Security.Cryptography.Rfc2898DeriveBytes(plain, 16, 100000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(pbkdf2.Salt) & ":" & Convert.ToBase64String(pbkdf2.GetBytes(32))
+        End Using
+    End Function
 
     Public Function vldEmail(ByVal emlAddress As String) As Boolean
         Dim objRegEx As System.Text.RegularExpressions.Regex = _

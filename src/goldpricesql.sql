@@ -15,9 +15,11 @@ CREATE TABLE IF NOT EXISTS goldpricesql.`Gold Price` (
 CREATE DATABASE IF NOT EXISTS userid;
 CREATE TABLE IF NOT EXISTS userid.Login (
   `User` VARCHAR(45) NOT NULL,
-  `Password` VARCHAR(45) NOT NULL,
+  `Password` VARCHAR(100) NOT NULL,
   `EMail` VARCHAR(100) NOT NULL
 );
+-- Widens the column on a database made before Form3 stored a salted password hash.
+ALTER TABLE userid.Login MODIFY `Password` VARCHAR(100) NOT NULL;
 
 CREATE USER IF NOT EXISTS 'goldprice'@'localhost' IDENTIFIED BY 'goldprice-live';
 CREATE USER IF NOT EXISTS 'goldprice'@'127.0.0.1' IDENTIFIED BY 'goldprice-live';

@@ -50,6 +50,10 @@ Public Class CalculatorTests
         calc.btnCalculator.PerformClick()
         Assert.Equal("500", calc.lblPrice.Text)
         Assert.Equal(Color.Blue, calc.lblGram.ForeColor)
+
+        calc.txtValue.Text = ""
+        calc.btnCalculator.PerformClick()
+        Assert.Equal("0", calc.lblPrice.Text)
     End Sub
 
     <Fact>
@@ -75,6 +79,8 @@ Public Class CalculatorTests
         Assert.Equal(Color.Blue, calc.lblGram.ForeColor)
 
         calc.txtValue.Text = "0"
+        Assert.Equal({"Value"}, Captions(Sub() calc.btnBGN.PerformClick()))
+        calc.txtValue.Text = "one"
         Assert.Equal({"Value"}, Captions(Sub() calc.btnBGN.PerformClick()))
     End Sub
 

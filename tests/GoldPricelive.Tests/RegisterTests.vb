@@ -7,18 +7,23 @@ Public Class RegisterTests
 
     Private Const TestEmail As String = "xunit-register@example.com"
 
-    Private Shared Function Sql(ByVal text As String) As Integer
+    Private Shared Function Sql(ByVal text As String) As Object
         Using connection As New MySqlConnection(Gold_Price_live.My.MySettings.Default.useridConnectionString)
             connection.Open()
             Using command As New MySqlCommand(text, connection)
                 command.Parameters.AddWithValue("@EMail", TestEmail)
-                Return CInt(command.ExecuteScalar())
+                Return command.ExecuteScalar()
             End Using
         End Using
     End Function
 
     Private Shared Function Logins() As Integer
-        Return Sql("SELECT COUNT(*) FROM Login WHERE EMail = @EMail")
+        Return CInt(Sql("SELECT COUNT(*) FROM Login WHERE EMail = @EMail"))
+    End Function
+
+    ' The state of the connection that Form3 opens on each click.
+    Private Shared Function RegisterConnectionState(ByVal register As Form3) As ConnectionState
+        Return CType(GetType(Form3).GetField("MySqlConnection", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(register), MySqlConnection).State
     End Function
 
     Public Sub New()
@@ -45,10 +50,16 @@ Public Class RegisterTests
         Dim register As Form3 = Filled("xunit-user", TestEmail, "secret")
         Assert.Equal(1, Captions(Sub() register.btnRegistered.PerformClick()).Count)
         Assert.Equal(1, Logins())
+        Assert.Equal(ConnectionState.Closed, RegisterConnectionState(register))
+        Dim stored() As String = CStr(Sql("SELECT Password FROM Login WHERE EMail = @EMail")).Split(":"c)
+        Using pbkdf2 As New Security.Cryptography.Rfc2898DeriveBytes("secret", Convert.FromBase64String(stored(0)), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Assert.Equal(stored(1), Convert.ToBase64String(pbkdf2.GetBytes(32)))
+        End Using
 
         Dim again As List(Of String) = Captions(Sub() register.btnRegistered.PerformClick())
-        Assert.Equal(2, again.Count)
+        Assert.Equal(1, again.Count)
         Assert.Equal(1, Logins())
+        Assert.Equal(ConnectionState.Closed, RegisterConnectionState(register))
     End Sub
 
     <Fact>
@@ -58,12 +69,13 @@ Public Class RegisterTests
 
         register.Email.Text = TestEmail
         register.Retype.Text = "other"
-        Assert.Equal(2, Captions(Sub() register.btnRegistered.PerformClick()).Count)
+        Assert.Equal(1, Captions(Sub() register.btnRegistered.PerformClick()).Count)
 
         register.Retype.Text = "secret"
         register.Username.Text = ""
-        Assert.Equal(2, Captions(Sub() register.btnRegistered.PerformClick()).Count)
+        Assert.Equal(1, Captions(Sub() register.btnRegistered.PerformClick()).Count)
         Assert.Equal(0, Logins())
+        Assert.Equal(ConnectionState.Closed, RegisterConnectionState(register))
     End Sub
 
     <Fact>
