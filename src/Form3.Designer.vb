@@ -32,10 +32,10 @@ Partial Class Form3
         Me.Password = New System.Windows.Forms.TextBox
         Me.Username = New System.Windows.Forms.TextBox
         Me.Label5 = New System.Windows.Forms.Label
-        Me.lblImail = New System.Windows.Forms.Label
+        Me.lblEmail = New System.Windows.Forms.Label
         Me.LblRetype = New System.Windows.Forms.Label
         Me.lblPassword = New System.Windows.Forms.Label
-        Me.lvlUserId = New System.Windows.Forms.Label
+        Me.lblUserId = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -51,10 +51,10 @@ Partial Class Form3
         Me.GroupBox1.Controls.Add(Me.Password)
         Me.GroupBox1.Controls.Add(Me.Username)
         Me.GroupBox1.Controls.Add(Me.Label5)
-        Me.GroupBox1.Controls.Add(Me.lblImail)
+        Me.GroupBox1.Controls.Add(Me.lblEmail)
         Me.GroupBox1.Controls.Add(Me.LblRetype)
         Me.GroupBox1.Controls.Add(Me.lblPassword)
-        Me.GroupBox1.Controls.Add(Me.lvlUserId)
+        Me.GroupBox1.Controls.Add(Me.lblUserId)
         Me.GroupBox1.Location = New System.Drawing.Point(3, 3)
         Me.GroupBox1.MaximumSize = New System.Drawing.Size(314, 176)
         Me.GroupBox1.MinimumSize = New System.Drawing.Size(314, 176)
@@ -151,15 +151,15 @@ Partial Class Form3
         Me.Label5.Size = New System.Drawing.Size(0, 13)
         Me.Label5.TabIndex = 15
         '
-        'lblImail
+        'lblEmail
         '
-        Me.lblImail.AutoSize = True
-        Me.lblImail.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.lblImail.Location = New System.Drawing.Point(6, 104)
-        Me.lblImail.Name = "lblImail"
-        Me.lblImail.Size = New System.Drawing.Size(37, 13)
-        Me.lblImail.TabIndex = 14
-        Me.lblImail.Text = "Email"
+        Me.lblEmail.AutoSize = True
+        Me.lblEmail.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.lblEmail.Location = New System.Drawing.Point(6, 104)
+        Me.lblEmail.Name = "lblEmail"
+        Me.lblEmail.Size = New System.Drawing.Size(37, 13)
+        Me.lblEmail.TabIndex = 14
+        Me.lblEmail.Text = "Email"
         '
         'LblRetype
         '
@@ -181,15 +181,15 @@ Partial Class Form3
         Me.lblPassword.TabIndex = 12
         Me.lblPassword.Text = "Password"
         '
-        'lvlUserId
+        'lblUserId
         '
-        Me.lvlUserId.AutoSize = True
-        Me.lvlUserId.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.lvlUserId.Location = New System.Drawing.Point(6, 26)
-        Me.lvlUserId.Name = "lvlUserId"
-        Me.lvlUserId.Size = New System.Drawing.Size(50, 13)
-        Me.lvlUserId.TabIndex = 11
-        Me.lvlUserId.Text = "User ID"
+        Me.lblUserId.AutoSize = True
+        Me.lblUserId.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.lblUserId.Location = New System.Drawing.Point(6, 26)
+        Me.lblUserId.Name = "lblUserId"
+        Me.lblUserId.Size = New System.Drawing.Size(50, 13)
+        Me.lblUserId.TabIndex = 11
+        Me.lblUserId.Text = "User ID"
         '
         'Form3
         '
@@ -214,10 +214,10 @@ Partial Class Form3
     Friend WithEvents Password As System.Windows.Forms.TextBox
     Friend WithEvents Username As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents lblImail As System.Windows.Forms.Label
+    Friend WithEvents lblEmail As System.Windows.Forms.Label
     Friend WithEvents LblRetype As System.Windows.Forms.Label
     Friend WithEvents lblPassword As System.Windows.Forms.Label
-    Friend WithEvents lvlUserId As System.Windows.Forms.Label
+    Friend WithEvents lblUserId As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
 End Class
