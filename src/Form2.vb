@@ -66,10 +66,10 @@ Public Class Form2
         Dim k As Double = lstListBox1.SelectedItem
         Dim quantity As Double = If(IsNumeric(txtValue.Text), CDbl(txtValue.Text), 0)
         ' The fixed leva-per-euro rate.
-        Dim dollartoeur As Double = 1.95583
+        Dim levaPerEuro As Double = 1.95583
         If cbMeasure.Text = "EUR" Then
             ' When the measure is neither EUR nor USD, result stays 0, so both prices come out 0.
-            result = dollartoeur
+            result = levaPerEuro
         ElseIf cbMeasure.Text = "USD" Then
             result = lblUSD.Text
         End If
