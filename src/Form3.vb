@@ -15,7 +15,6 @@ Public Class Form3
 
         Dim reader As MySqlDataReader
         Dim MySqlCommand As MySqlCommand
-        Dim MySqlDataAdapter As MySqlDataAdapter
         Dim sqlQuery As String
 
         Try
@@ -43,13 +42,11 @@ Public Class Form3
             MsgBox("Not a valid Email address", MsgBoxStyle.Critical, "Error")
 
         Else
-            MySqlDataAdapter = New MySqlDataAdapter()
             sqlQuery = "Select * FROM Login WHERE User = @User;"
             MySqlCommand = New MySqlCommand()
             MySqlCommand.Connection = MySqlConnection
             MySqlCommand.CommandText = sqlQuery
             MySqlCommand.Parameters.AddWithValue("@User", Username.Text)
-            MySqlDataAdapter.SelectCommand = MySqlCommand
 
             If Username.Text = "" Then
                 MsgBox("Enter a Username ")
@@ -61,11 +58,10 @@ Public Class Form3
                 MsgBox("Imvalid password")
             Else
                 reader = MySqlCommand.ExecuteReader
-                If reader.HasRows = "0" Then
+                If Not reader.HasRows Then
 
                     MySqlCommand.Connection.Close()
                     MySqlCommand.Connection.Open()
-                    Dim MySqlDataAdapter_new As New MySqlDataAdapter
                     sqlQuery = "INSERT INTO Login (User,Password,EMail) VALUES (@NewUser,@Password,@EMail)"
                     MySqlCommand.Connection = MySqlConnection
                     MySqlCommand.CommandText = sqlQuery
@@ -73,10 +69,9 @@ Public Class Form3
                     MySqlCommand.Parameters.AddWithValue("@NewUser", Username.Text)
                     MySqlCommand.Parameters.AddWithValue("@Password", HashPassword(Password.Text))
                     MySqlCommand.Parameters.AddWithValue("@EMail", Email.Text)
-                    MySqlDataAdapter_new.SelectCommand = MySqlCommand
                     reader = MySqlCommand.ExecuteReader
                     MsgBox("You are now registered", MsgBoxStyle.Information)
-                ElseIf reader.HasRows = "1" Then
+                ElseIf reader.HasRows Then
                     MsgBox("Existing Username", MsgBoxStyle.Critical)
 
 
